@@ -17,9 +17,8 @@ Public Class Form1
         ' inside StartOmniRig or initRelay ends that call, and execution continues with the next
         ' line here.
         On Error Resume Next ' Defer error handling.
-        ' Registry value names are case-insensitive, so "xPosition" reads the "XPosition" value
-        ' that FormClosing writes.
-        X = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "xPosition", Nothing)
+        ' Reads the same value names that FormClosing writes (they are case-sensitive under Mono).
+        X = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "XPosition", Nothing)
         Y = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "YPosition", Nothing)
 
         ' Error 13 is a type mismatch: a stored position could not be converted to a number. The
@@ -169,7 +168,7 @@ Public Class Form1
         Label2.Text = Format(Rig.GetTxFrequency, "###,###,###")
         ' Pads to 11 digits for CheckBand, e.g. 14074000 -> "00014074000"; Val reads it back as
         ' 14074000. Str adds a leading space for positive numbers, and Trim removes it.
-        freq = Right("00000000000" & Trim(Str(Rig.GetTxFrequency)), 11)
+        freq = Strings.Right("00000000000" & Trim(Str(Rig.GetTxFrequency)), 11)
         CheckBand()
 
     End Sub
