@@ -56,7 +56,6 @@ Namespace OmniRig
                         status = "On-line"
                     End If
                 Next
-                If status = "Not configured" Then frequency = 0
                 Dim paramsChanged = type <> rig.Type OrElse frequency <> rig.Frequency
                 Dim statusChanged = status <> rig.Status
                 rig.Type = type

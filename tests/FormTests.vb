@@ -26,18 +26,17 @@ Public Class FormTests
     ' Swaps the whole file at once, so that the stand-in never reads it half written.
     Sub SetRigs(ParamArray lines As String())
         IO.File.WriteAllLines(RigsFile & ".new", lines)
-        If IO.File.Exists(RigsFile) Then IO.File.Replace(RigsFile & ".new", RigsFile, Nothing) Else IO.File.Move(RigsFile & ".new", RigsFile)
+        IO.File.Replace(RigsFile & ".new", RigsFile, Nothing)
     End Sub
 
     Shared Sub Store(name As String, value As Object)
         Registry.SetValue(SettingsKey, name, value)
     End Sub
 
-    Function Open() As Form1
+    Sub Open()
         form = New Form1
         form.Show()
-        Return form
-    End Function
+    End Sub
 
     ''' <summary>Pumps the form's messages until the condition holds, for at most five seconds.</summary>
     Shared Sub WaitFor(condition As Func(Of Boolean))
