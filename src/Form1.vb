@@ -13,9 +13,9 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim X As Long, Y As Long, ErrMsg As String
         Err.Clear() ' Clear Err object fields.
-        ' On Error Resume Next stays in effect for the rest of this handler. An exception raised
-        ' inside StartOmniRig or initRelay ends that call, and execution continues with the next
-        ' line here.
+        ' On Error Resume Next stays in effect for the rest of this handler. StartOmniRig shows its
+        ' own message when the engine cannot be created; a relay board that cannot be opened is
+        ' shown below.
         On Error Resume Next ' Defer error handling.
         ' Reads the same value names that FormClosing writes (they are case-sensitive under Mono).
         X = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "XPosition", Nothing)
@@ -31,7 +31,9 @@ Public Class Form1
             Me.Top = Y
         End If
         StartOmniRig()
+        Err.Clear()
         initRelay()
+        If Err.Number <> 0 Then MsgBox(Err.Description)
 
     End Sub
 
@@ -49,9 +51,11 @@ Public Class Form1
 
     ''' <summary>
     ''' Connects only once. It accepts an interface version from 257 (&amp;H101) to &amp;H299;
-    ''' anything outside that window releases the engine and shows the message.
+    ''' anything outside that window, or an engine that cannot be created, releases the engine and
+    ''' shows the message.
     ''' </summary>
     Private Sub StartOmniRig()
+        On Error GoTo Failed
         ' Already started
         If OmniRigEngine IsNot Nothing Then
             Exit Sub
@@ -89,6 +93,7 @@ Public Class Form1
         End If
 
         ' Failed
+Failed:
         OmniRigEngine = Nothing
         MsgBox("OmniRig Is Not installed Or has a wrong version number")
 
