@@ -71,17 +71,17 @@ Public Class Form1
             ' Too new
         Else
             ' OK
-            Dim lastRigAhn As Integer
-            lastRigAhn = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "Rig", Nothing)
+            Dim lastRigNo As Integer
+            lastRigNo = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "Rig", Nothing)
 
             ' A missing "Rig" value converts to 0, which equals Nothing for an Integer, so the
             ' default is rig 1.
-            If lastRigAhn = Nothing Then
-                lastRigAhn = 1
+            If lastRigNo = Nothing Then
+                lastRigNo = 1
             End If
 
-            SelectRig(lastRigAhn)
-            Select Case lastRigAhn
+            SelectRig(lastRigNo)
+            Select Case lastRigNo
                 Case 1
                     RadioButton1.Checked = True
                     RadioButton2.Checked = False
