@@ -144,7 +144,7 @@ Failed:
         If RigNumber <> OurRigNo Then
             Exit Sub
         End If
-        Me.Invoke(New ShowRigParamsDelegate(AddressOf ShowRigStatus))
+        Me.Invoke(New ShowRigStatusDelegate(AddressOf ShowRigStatus))
     End Sub
 
     Private Sub OmniRigEngine_ParamsChange(ByVal RigNumber As Long, ByVal Params As Long) Handles OmniRigEngine.ParamsChange
