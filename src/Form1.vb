@@ -151,7 +151,7 @@ Failed:
         If RigNumber <> OurRigNo Then
             Exit Sub
         End If
-        Me.Invoke(New ShowRigParamsDelegate(AddressOf Sendto))
+        Me.Invoke(New ShowRigParamsDelegate(AddressOf ShowRigParams))
     End Sub
 
     Private Sub RadioButton1_Click(sender As Object, e As EventArgs) Handles RadioButton1.Click
@@ -165,7 +165,7 @@ Failed:
     ''' <summary>
     ''' Called from rig events, from the one-second Timer1 poll and from Button1.
     ''' </summary>
-    Private Sub Sendto()
+    Private Sub ShowRigParams()
         If Rig Is Nothing Then
             Exit Sub
         End If
@@ -330,7 +330,7 @@ Failed:
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Sendto()
+        ShowRigParams()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -386,7 +386,7 @@ Failed:
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dialog1.Visible = True
-        Sendto()
+        ShowRigParams()
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
