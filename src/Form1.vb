@@ -11,7 +11,7 @@ Public Class Form1
     Dim band As Integer
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim X As Long, Y As Long, ErrMsg As String
+        Dim X As Long, Y As Long
         Err.Clear() ' Clear Err object fields.
         ' On Error Resume Next stays in effect for the rest of this handler. StartOmniRig shows its
         ' own message when the engine cannot be created; a relay board that cannot be opened is
@@ -191,71 +191,69 @@ Failed:
         ' A missing value converts to False, so band lookup is the default. When "GENE" is true,
         ' band is always 999.
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "GENE", Nothing) = False Then
-            With freq
-                Select Case Val(freq)
-                    Case 1800000 To 2000000
-                        band = 160
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "160", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 3500000 To 4000000
-                        band = 80
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "80", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    ' Each range is inclusive at both ends. A per-band value that is missing or
-                    ' False zeroes freq, but band is still set.
-                    Case 5350000 To 5367000
-                        band = 60
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "60", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 7000000 To 7300000
-                        band = 40
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "40", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 10100000 To 10150000
-                        band = 30
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "30", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 14000000 To 14350000
-                        band = 20
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "20", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 18068000 To 18168000
-                        band = 17
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "17", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 21000000 To 21450000
-                        band = 15
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "15", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 24890000 To 24990000
-                        band = 12
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "12", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 28000000 To 29700000
-                        band = 10
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "10", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    Case 50000000 To 52000000
-                        band = 6
-                        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "6", Nothing) = False Then
-                            freq = "00000000000"
-                        End If
-                    ' Outside every listed range, band becomes 0.
-                    Case Else
+            Select Case Val(freq)
+                Case 1800000 To 2000000
+                    band = 160
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "160", Nothing) = False Then
                         freq = "00000000000"
-                        band = 0
-                End Select
-            End With
+                    End If
+                Case 3500000 To 4000000
+                    band = 80
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "80", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                ' Each range is inclusive at both ends. A per-band value that is missing or
+                ' False zeroes freq, but band is still set.
+                Case 5350000 To 5367000
+                    band = 60
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "60", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                Case 7000000 To 7300000
+                    band = 40
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "40", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                Case 10100000 To 10150000
+                    band = 30
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "30", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                Case 14000000 To 14350000
+                    band = 20
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "20", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                Case 18068000 To 18168000
+                    band = 17
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "17", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                Case 21000000 To 21450000
+                    band = 15
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "15", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                Case 24890000 To 24990000
+                    band = 12
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "12", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                Case 28000000 To 29700000
+                    band = 10
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "10", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                Case 50000000 To 52000000
+                    band = 6
+                    If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\DALSAVO\AntennaSwitcher", "6", Nothing) = False Then
+                        freq = "00000000000"
+                    End If
+                ' Outside every listed range, band becomes 0.
+                Case Else
+                    freq = "00000000000"
+                    band = 0
+            End Select
         Else
             band = 999
         End If
