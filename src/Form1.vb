@@ -1,5 +1,3 @@
-Imports System.IO.Ports
-
 Public Class Form1
 
     WithEvents OmniRigEngine As OmniRig.OmniRigX
